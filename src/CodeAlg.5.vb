@@ -5,8 +5,6 @@ Partial Module CodeAlg
 ''' Every Click handler below has the same shape: leave if RunProj.isINITIALIZATED is set, open a
 ''' PropertysSobyt, change properties, then call Zavershit.
 ''' </summary>
-Public WithEvents Окно10КнопкаОтели0 As runB,Окно10КнопкаКарта0 As runB,Окно10КнопкаИстория0 As runB,Окно10Кнопка10 As runB,Окно10Кнопкапрограмма0 As runB
-Public WithEvents Окно20Кнопка_Зереннур0 As runB,Окно20КнопкаСункар0 As runB,Окно20КнопкаЗеренТур0 As runB,Окно20КнопкаКарагайлы0 As runB,Окно20КнопкаТулпар0 As runB,Окно20КнопкаВосточная0 As runB,Окно20КнопкаКалкаман0 As runB,Окно20Кнопкамалиновый0 As runB
 Public Sub Окно10КнопкаОтели0_Click(sender As Object,e As System.EventArgs) Handles Окно10КнопкаОтели0.Click
 ' While isINITIALIZATED is True the handler returns at once, so clicks in that state open no
 ' window.
