@@ -85,7 +85,6 @@ Public Class Propertys
     Private ReadOnly Obj As Control
     ''' <summary>The media's picture as read from its file, before it is fitted to the media's size.</summary>
     Private Kartinka As Image
-    Private ImyaFaila As String
 
     Public Sub New(obj As Control)
         Me.Obj = obj
@@ -125,12 +124,8 @@ Public Class Propertys
     End Property
 
     ''' <summary>The media's picture file, relative to the program's folder.</summary>
-    Public Property Picture As String
-        Get
-            Return ImyaFaila
-        End Get
+    Public WriteOnly Property Picture As String
         Set(value As String)
-            ImyaFaila = value
             Kartinka = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, value))
             Refresh()
         End Set
