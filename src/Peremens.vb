@@ -45,10 +45,8 @@ Public Module peremens
         End Get
     End Property
 
-    ''' <summary>True for True and for "Да", False for anything else.</summary>
-    Public Function returnBoolean(value As Object) As Boolean
-        If TypeOf value Is Boolean Then Return value
-        Return DaOrNet(TryCast(value, String))
+    Public Function returnBoolean(value As Boolean) As Boolean
+        Return value
     End Function
 
     Public Function DaOrNet(text As String) As Boolean
