@@ -5,7 +5,7 @@
 Public Class runF
     Inherits Form
     Public ReadOnly Property Props As New Propertys(Me)
-    Private zakryvaetsya As Boolean, osvobozhdena As Boolean
+    Private zakryvaetsya As Boolean
 
     Public Sub New()
         ' The design places every window itself.
@@ -24,13 +24,6 @@ Public Class runF
         Finally
             zakryvaetsya = False
         End Try
-    End Sub
-
-    ''' <summary>Mono may dispose a form more than once: Disposed is raised the first time only.</summary>
-    Protected Overrides Sub Dispose(disposing As Boolean)
-        If osvobozhdena Then Return
-        osvobozhdena = True
-        MyBase.Dispose(disposing)
     End Sub
 End Class
 
